@@ -1,0 +1,4 @@
+Partial Class T3GTweak
+    Inherits System.Windows.Forms.Form
+
+End Class

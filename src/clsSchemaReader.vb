@@ -1,0 +1,3 @@
+Public Class clsSchemaReader
+
+End Class
