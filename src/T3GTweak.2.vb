@@ -1,4 +1,4 @@
-Partial Public Class T3GTweak
+Partial Friend Class T3GTweak
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
