@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' Answers the modal windows (forms, message boxes, dialogs) that an action opens, in the order
 ''' they open, from a Windows Forms timer that ticks inside their modal loops.
@@ -5,22 +7,25 @@
 Friend Module Modal
 
     ''' <summary>
-    ''' Runs show, handing each modal window it opens to the next answer; a window still open after
-    ''' its answer is closed (a message box then answers Cancel). Throws what an answer threw, or
-    ''' when fewer windows opened than there are answers.
+    ''' Runs show, handing each window it opens to the next answer; a window still open after its
+    ''' answer, or beyond the answers, is closed (a message box then answers Cancel). Returns the
+    ''' text of every window that opened. Throws what an answer threw, or when fewer windows opened
+    ''' than there are answers.
     ''' </summary>
-    Friend Sub Answer(ByVal show As Action, ByVal ParamArray answers As Action(Of Form)())
+    Friend Function Answer(ByVal show As Action, ByVal ParamArray answers As Action(Of Form)()) As List(Of String)
         Dim handled As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim pending As New Queue(Of Action(Of Form))(answers)
+        Dim seen As New List(Of String)
         Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 30}
         AddHandler timer.Tick,
             Sub()
-                Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not handled.Contains(f))
-                If shown Is Nothing OrElse pending.Count = 0 Then Return
+                Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not handled.Contains(f))
+                If shown Is Nothing Then Return
                 handled.Add(shown)
+                seen.Add(TextOf(shown))
                 Try
-                    pending.Dequeue()(shown)
+                    If pending.Count > 0 Then pending.Dequeue()(shown)
                 Catch ex As Exception
                     If failure Is Nothing Then failure = ex
                 End Try
@@ -34,12 +39,15 @@ Friend Module Modal
             timer.Dispose()
         End Try
         If failure IsNot Nothing Then Throw New Exception("An answer failed: " & failure.Message, failure)
-        If pending.Count > 0 Then Throw New Exception(pending.Count & " window(s) never opened")
-    End Sub
+        If pending.Count > 0 Then Throw New Exception(pending.Count & " window(s) never opened; seen: " & String.Join(" | ", seen))
+        Return seen
+    End Function
 
-    ''' <summary>The text of every label-like control in a window, its title first.</summary>
+    ''' <summary>A window's title, a message box's text, and the text of its controls.</summary>
     Friend Function TextOf(ByVal window As Form) As String
         Dim parts As New List(Of String) From {window.Text}
+        Dim message As FieldInfo = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If message IsNot Nothing Then parts.Add(CStr(message.GetValue(window)))
         Dim walk As Action(Of Control) = Nothing
         walk = Sub(c)
                    For Each child As Control In c.Controls
@@ -50,5 +58,28 @@ Friend Module Modal
         walk(window)
         Return String.Join(vbLf, parts)
     End Function
+
+    ''' <summary>Clicks the button of a window or message box whose text, without its &amp;, is text.</summary>
+    Friend Sub Click(ByVal window As Form, ByVal text As String)
+        Dim buttons As New List(Of Button)
+        Dim field As FieldInfo = window.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If field IsNot Nothing Then buttons.AddRange(CType(field.GetValue(window), Button()).Where(Function(b) b IsNot Nothing))
+        Dim walk As Action(Of Control) = Nothing
+        walk = Sub(c)
+                   For Each child As Control In c.Controls
+                       If TypeOf child Is Button Then buttons.Add(CType(child, Button))
+                       walk(child)
+                   Next
+               End Sub
+        walk(window)
+        buttons.First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+    End Sub
+
+    ''' <summary>Answers an open or save file dialog with a file, as a user typing its name.</summary>
+    Friend Sub ChooseFile(ByVal dialog As FileDialog, ByVal path As String)
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
+        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+    End Sub
 
 End Module
