@@ -10,6 +10,27 @@ Partial Friend Class T3GTweak
     Public WithEvents btnBtnColorDisabled As System.Windows.Forms.Button
     Public WithEvents btnBtnColorNormal As System.Windows.Forms.Button
     Public WithEvents btnBtnColorSelected As System.Windows.Forms.Button
+    Private WithEvents BoundSettings As My.MySettings = My.Settings
+
+    ''' <summary>
+    ''' Mono's Windows Forms bindings do not follow INotifyPropertyChanged, so when code changes a
+    ''' setting (ReadConfig, ImportConfig, Reset), the controls bound to it read it back here.
+    ''' </summary>
+    Private Sub BoundSettings_PropertyChanged(ByVal sender As Object, ByVal e As PropertyChangedEventArgs) Handles BoundSettings.PropertyChanged
+        If IsDisposed Then Exit Sub
+        Dim pending As New Stack(Of Control)
+        pending.Push(Me)
+        While pending.Count > 0
+            Dim bound As Control = pending.Pop()
+            For Each setting As Binding In bound.DataBindings
+                If setting.BindingMemberInfo.BindingField = e.PropertyName Then setting.ReadValue()
+            Next
+            For Each child As Control In bound.Controls
+                pending.Push(child)
+            Next
+        End While
+    End Sub
+
 
     Private Sub T3GTweak_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Assigned first, ahead of every later step in Load, so anything that reaches this form
@@ -357,16 +378,16 @@ Partial Friend Class T3GTweak
     Private Sub tbarGemScale_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarGemScale.Scroll
         txtbxGemScale.Text = My.Settings.LightGemScale
     End Sub
-    Private Sub tbarCompassScale_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbarCompassScale_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarCompassScale.Scroll
         txtbxCompassScale.Text = My.Settings.CompassScale
     End Sub
-    Private Sub tbarHealthScale_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbarHealthScale_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarHealthScale.Scroll
         txtbxHealthScale.Text = My.Settings.HealthMeterScale
     End Sub
     Private Sub tbarItemDisplay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarItemDisplay.Scroll
         txtbxItemScale.Text = My.Settings.ItemDisplayScale
     End Sub
-    Private Sub tbarBJAnim_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbarBJAnim_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarBJAnim.Scroll
         txtbxBJAnimSpeed.Text = My.Settings.BJAnimSpeed
     End Sub
     Private Sub tbarVisAcuEasy_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarVisAcuEasy.Scroll

@@ -98,6 +98,7 @@ Public Class clsReadCurrentInstall
         ' The mapping is name, size, extra, so index 1 is the size. A size of 0.75 is stored as
         ' 75, matching the ×100 units used by the other scaled settings.
         Dim array_font1() As String = Papyrus14__tp.Split(",")
+        frmCurrentInstallTemp.lstbxViewFonts1.Items.Clear()
         frmCurrentInstallTemp.lstbxViewFonts1.Items.AddRange(array_font1)
         Dim FontSizeCrossHair = Convert.ToDecimal(frmCurrentInstallTemp.lstbxViewFonts1.Items.Item(1))
         My.Settings.LoadTipFontSize = FontSizeCrossHair * 100
@@ -109,6 +110,7 @@ Public Class clsReadCurrentInstall
             Papyrus12__tp = Trim(Left(Papyrus12__tp, InStr(Papyrus12__tp, ";") - 1))
         End If
         Dim array_font2() As String = Papyrus12__tp.Split(",")
+        frmCurrentInstallTemp.lstbxViewFonts2.Items.Clear()
         frmCurrentInstallTemp.lstbxViewFonts2.Items.AddRange(array_font2)
         Dim FontSizeSubTitle = Convert.ToDecimal(frmCurrentInstallTemp.lstbxViewFonts2.Items.Item(1))
         My.Settings.SubTitleFontSize = FontSizeSubTitle * 100

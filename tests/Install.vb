@@ -1,0 +1,86 @@
+Imports System.IO
+Imports Microsoft.Win32
+
+''' <summary>Copies of the stand-in install (stubs/game) in temporary folders.</summary>
+Friend Module Install
+
+    Friend Const RegistryKey As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Ion Storm\Thief - Deadly Shadows"
+
+    ''' <summary>A new copy of stubs/game; with minimalist, the Minimalist uninstaller is added.</summary>
+    Friend Function Copy(Optional ByVal minimalist As Boolean = False) As String
+        Dim source As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(source, "stubs", "game"))
+            source = Path.GetDirectoryName(source.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        source = Path.Combine(source, "stubs", "game")
+        Dim target As String = Path.Combine(Path.GetTempPath(), "TDS-" & Path.GetRandomFileName())
+        For Each file As String In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
+            Dim copied As String = target & file.Substring(source.Length)
+            Directory.CreateDirectory(Path.GetDirectoryName(copied))
+            System.IO.File.Copy(file, copied)
+        Next
+        For Each exe As String In Directory.GetFiles(Path.Combine(target, "System"), "*.exe")
+            Process.Start("chmod", "+x """ & exe & """").WaitForExit()
+        Next
+        If minimalist Then System.IO.File.WriteAllText(Path.Combine(target, "Uninstall_Minimalist_Project_1-4-1.exe"), "")
+        Return target
+    End Function
+
+    ''' <summary>The path of a file in an install, from a path relative to it.</summary>
+    Friend Function PathOf(ByVal folder As String, ByVal relative As String) As String
+        Return Path.Combine(folder, relative.Replace("\"c, Path.DirectorySeparatorChar))
+    End Function
+
+    ''' <summary>Replaces text in a file of an install.</summary>
+    Friend Sub Edit(ByVal folder As String, ByVal relative As String, ByVal oldText As String, ByVal newText As String)
+        Dim name As String = PathOf(folder, relative)
+        Dim text As String = System.IO.File.ReadAllText(name)
+        Assert.Contains(oldText, text)
+        System.IO.File.WriteAllText(name, text.Replace(oldText, newText))
+    End Sub
+
+End Module
+
+''' <summary>
+''' The main window started as the program starts it: on a new copy of the stand-in install that
+''' ION_ROOT points at, with settings at their defaults, a user name saved and fading off. Dispose
+''' closes it and puts the old ION_ROOT back.
+''' </summary>
+Friend Class Started
+    Implements IDisposable
+
+    Friend ReadOnly Folder As String
+    Friend ReadOnly Window As T3GTweak
+    Friend ReadOnly StartWindows As List(Of String)
+    Private ReadOnly oldRoot As Object = Registry.GetValue(Install.RegistryKey, "ION_ROOT", Nothing)
+
+    Friend Shared ReadOnly Property Settings As T3GoldTweak.My.MySettings
+        Get
+            Return T3GoldTweak.My.MySettings.Default
+        End Get
+    End Property
+
+    Friend Sub New(Optional ByVal minimalist As Boolean = False, Optional ByVal prepare As Action(Of String) = Nothing)
+        Settings.Reset()
+        Settings.UserName = "Tester"
+        Settings.NoFading = True
+        Folder = Install.Copy(minimalist)
+        If prepare IsNot Nothing Then prepare(Folder)
+        Registry.SetValue(Install.RegistryKey, "ION_ROOT", Folder)
+        Window = Program.Forms.T3GTweak
+        StartWindows = Modal.Answer(Sub() Window.Show())
+    End Sub
+
+    Friend Sub Dispose() Implements IDisposable.Dispose
+        Window.Close()
+        Window.Dispose()
+        If oldRoot Is Nothing Then
+            Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Ion Storm\Thief - Deadly Shadows", True)
+                key.DeleteValue("ION_ROOT", False)
+            End Using
+        Else
+            Registry.SetValue(Install.RegistryKey, "ION_ROOT", oldRoot)
+        End If
+    End Sub
+
+End Class
