@@ -7,11 +7,10 @@ Public Class clsConfigImport
     Public Shared Function ImportConfig() As CallType()
         Dim INITOOL As clsIniFile
         Dim AppPath As String
-        ' When MinimalistInstall is off, the path comes from OpenFileDialog1 on the main form, so
-        ' a file must already have been chosen there. Otherwise the fixed Minimalist.t3c under My
-        ' Documents is read.
+        ' When MinimalistInstall is off, the path is the file its caller stored in
+        ' My.Settings.UserConfig. Otherwise the fixed Minimalist.t3c under My Documents is read.
         If My.Settings.MinimalistInstall = False Then
-            AppPath = T3GTweak.OpenFileDialog1.FileName
+            AppPath = My.Settings.UserConfig
         Else : AppPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\T3GTweakConfig\Minimalist.t3c"
         End If
         ' This is built outside every Try, so an exception from the constructor reaches the caller

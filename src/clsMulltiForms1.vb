@@ -48,7 +48,7 @@ Public Class clsMulltiForms1
         My.Forms.T3GTweak.txtbxTactExp.Text = My.Settings.TactAcuValueExpert
         My.Forms.T3GTweak.txtbxHitExp.Text = My.Settings.HitpointsMultValueExpert
         My.Forms.T3GTweak.txtbxComExp.Text = My.Settings.CombatSpeedMultValueExpert
-        My.Forms.T3GTweak.txtbxAIExp.Text = My.Settings.AIPlayerDamageMultEasy
+        My.Forms.T3GTweak.txtbxAIExp.Text = My.Settings.AIPlayerDamageMultExpert
     End Function
 
     ''' <summary>

@@ -50,7 +50,7 @@ Public Class clsReadCurrentInstall
         '-----Do Movies Play at Start?----
 
         If ShowIntroMovies IsNot Nothing Then
-            My.Settings.NoOpeningMov = ShowIntroMoviestb
+            My.Settings.NoOpeningMov = Not ShowIntroMoviestb
         Else
             MsgBox("ShowIntroMovies under [PCStartup] in DEFAULT.INI not found")
         End If
@@ -60,7 +60,7 @@ Public Class clsReadCurrentInstall
         ' This is an exact, case-sensitive string match against the full five-movie list in this
         ' order. Any other value, including a reordered or shortened list or an empty one, sets
         ' IntroMovOnStart to True.
-        If ShowIntroMovies = "d:\content\t3\VideoTextures\eidos-logo.bik;d:\content\t3\VideoTextures\ionstorm-logo.bik;d:\content\t3\VideoTextures\Copyright.bik;d:\content\t3\VideoTextures\nvidia.bik;d:\content\t3\VideoTextures\eax.bik" Then
+        If ShortIntroMovies = "d:\content\t3\VideoTextures\eidos-logo.bik;d:\content\t3\VideoTextures\ionstorm-logo.bik;d:\content\t3\VideoTextures\Copyright.bik;d:\content\t3\VideoTextures\nvidia.bik;d:\content\t3\VideoTextures\eax.bik" Then
             My.Settings.IntroMovOnStart = False
         Else
             My.Settings.IntroMovOnStart = True
@@ -206,9 +206,8 @@ Public Class clsReadCurrentInstall
         End If
 
         Dim ShowNavArrow = objIniFileT3UI.GetString("DefaultBouncingArrow", "Active", "")
-        ' This key is tested against "ACTIVE", not "VISIBLE". Any other value, or a missing key
-        ' (""), sets NoBouncingArrow to True.
-        If ShowNavArrow = "ACTIVE" Then
+        ' Any value other than "VISIBLE", or a missing key (""), sets NoBouncingArrow to True.
+        If ShowNavArrow = "VISIBLE" Then
 
             My.Settings.NoBouncingArrow = False
         Else

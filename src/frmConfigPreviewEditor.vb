@@ -33,7 +33,7 @@ Public Class frmConfigPreviewEditor
             .Insert(12, "WriteResourceBlockFiles=" & frmEditorTweaks.chkbxWriteResBlock.Checked)
             .Insert(13, "WriteBlockFiles=" & frmEditorTweaks.chkbxWriteBlock.Checked)
             .Insert(14, "DynamicVertexPool=" & frmEditorTweaks.numDynVert.Value)
-            .Insert(15, "StaticVertexPool=" & frmEditorTweaks.numStatShadVert.Value)
+            .Insert(15, "StaticVertexPool=" & frmEditorTweaks.numStatVert.Value)
             .Insert(16, "StaticShadowVertexPool=" & frmEditorTweaks.numStatShadVert.Value)
         End With
 

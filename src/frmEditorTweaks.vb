@@ -254,7 +254,7 @@ Public Class frmEditorTweaks
         End If
     End Sub
 
-    Private Sub btnCurrentConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurrentConfig.Click
+    Private Sub btnCurrentConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurrentConfig.Click, PreviewAndSaveEditorConfigToolStripMenuItem.Click
         frmConfigPreviewEditor.ShowDialog()
     End Sub
 

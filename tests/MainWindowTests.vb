@@ -90,4 +90,13 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExpertAIBoxShowsTheExpertValue()
+        Using app As New Started()
+            Started.Settings.AIPlayerDamageMultExpert = 170
+            clsMulltiForms1.UpdateTBarVals()
+            Assert.Equal(170D, Decimal.Parse(app.Window.txtbxAIExp.Text))
+        End Using
+    End Sub
+
 End Class

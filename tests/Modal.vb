@@ -17,26 +17,39 @@ Friend Module Modal
         Dim pending As New Queue(Of Action(Of Form))(answers)
         Dim seen As New List(Of String)
         Dim failure As Exception = Nothing
-        Dim timer As New Timer With {.Interval = 30}
-        AddHandler timer.Tick,
-            Sub()
-                Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not handled.Contains(f))
-                If shown Is Nothing Then Return
-                handled.Add(shown)
-                seen.Add(TextOf(shown))
-                Try
-                    If pending.Count > 0 Then pending.Dequeue()(shown)
-                Catch ex As Exception
-                    If failure Is Nothing Then failure = ex
-                End Try
-                If Not shown.IsDisposed AndAlso shown.Visible Then shown.Close()
-            End Sub
-        timer.Start()
+        ' A timer does not tick again while its own Tick runs, so each answer gets a new timer for
+        ' the windows that it opens in turn.
+        Dim watch As Func(Of Timer) = Nothing
+        watch = Function()
+                    Dim timer As New Timer With {.Interval = 30}
+                    AddHandler timer.Tick,
+                        Sub()
+                            Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not handled.Contains(f))
+                            If shown Is Nothing Then Return
+                            handled.Add(shown)
+                            seen.Add(TextOf(shown))
+                            timer.Stop()
+                            Dim inner As Timer = watch()
+                            Try
+                                If pending.Count > 0 Then pending.Dequeue()(shown)
+                            Catch ex As Exception
+                                If failure Is Nothing Then failure = ex
+                            Finally
+                                inner.Stop()
+                                inner.Dispose()
+                            End Try
+                            If Not shown.IsDisposed AndAlso shown.Visible Then shown.Close()
+                            timer.Start()
+                        End Sub
+                    timer.Start()
+                    Return timer
+                End Function
+        Dim outer As Timer = watch()
         Try
             show()
         Finally
-            timer.Stop()
-            timer.Dispose()
+            outer.Stop()
+            outer.Dispose()
         End Try
         If failure IsNot Nothing Then Throw New Exception("An answer failed: " & failure.Message, failure)
         If pending.Count > 0 Then Throw New Exception(pending.Count & " window(s) never opened; seen: " & String.Join(" | ", seen))

@@ -35,4 +35,24 @@ Public Class ReadConfigTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ApplyThenReadConfigGivesBackTheMovieAndArrowChoices()
+        Using app As New Started()
+            Dim s = Started.Settings
+            ' The two movie choices are radio buttons on the main window, so at most one is set.
+            Dim rounds = {({True, False, True}), ({False, True, False})}
+            For round As Integer = 0 To 1
+                Dim chosen = rounds(round)
+                Dim other = rounds(1 - round)
+                s.NoOpeningMov = chosen(0) : s.IntroMovOnStart = chosen(1) : s.NoBouncingArrow = chosen(2)
+                Modal.Answer(Sub() clsApplyConfig.ApplyConfig())
+                s.NoOpeningMov = other(0) : s.IntroMovOnStart = other(1) : s.NoBouncingArrow = other(2)
+
+                clsReadCurrentInstall.ReadConfig()
+
+                Assert.Equal(chosen, {s.NoOpeningMov, s.IntroMovOnStart, s.NoBouncingArrow})
+            Next
+        End Using
+    End Sub
+
 End Class
