@@ -72,8 +72,18 @@ Friend Class Started
     End Sub
 
     Friend Sub Dispose() Implements IDisposable.Dispose
-        Window.Close()
+        If Not Window.IsDisposed Then Window.Close()
         Window.Dispose()
+        ' The other windows read the install folder when they are made: the next test gets new ones.
+        With Program.Forms
+            .frmEditorTweaks = Nothing
+            .frmConfigPreviewEditor = Nothing
+            .frmConfigPreview = Nothing
+            .frmUIDesigner = Nothing
+            .frmCurrentInstallTemp = Nothing
+            .frmTDSIniEdit = Nothing
+            .MDISchemaEditor = Nothing
+        End With
         If oldRoot Is Nothing Then
             Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Ion Storm\Thief - Deadly Shadows", True)
                 key.DeleteValue("ION_ROOT", False)

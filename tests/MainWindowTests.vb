@@ -99,4 +99,21 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ApplyKeepsTheFirstBackupAndWritesTheMinimalistFiles()
+        Using app As New Started(minimalist:=True)
+            Dim quotes As String = Install.PathOf(app.Folder, "CONTENT\T3\Books\English\String_Tags\Quotes.sch")
+            Dim original As String = File.ReadAllText(quotes)
+            Modal.Answer(Sub() clsApplyConfig.ApplyConfig())
+            Started.Settings.NoFlavorText = True
+            Modal.Answer(Sub() clsApplyConfig.ApplyConfig())
+            Assert.Equal(original, File.ReadAllText(quotes & ".bak"))
+            Assert.Equal(T3GoldTweak.My.Resources.QuotesNew, File.ReadAllText(quotes))
+            Dim fonts As New clsIniFile(app.Folder & "\System\DEFAULT.INI")
+            Assert.Equal("oldthief_font,0.81,0.80", fonts.GetString("FontMappings", "Papyrus14__tp", ""))
+            Assert.Equal("Papyrus_21,0.81,0.80", fonts.GetString("FontMappings", "Papyrus14__p", ""))
+            Assert.Equal(T3GoldTweak.My.Resources.InventoryMinimalist, File.ReadAllText(Install.PathOf(app.Folder, "CONTENT\T3\Books\English\String_Tags\Inventory.sch")))
+        End Using
+    End Sub
+
 End Class
