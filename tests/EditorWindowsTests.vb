@@ -102,12 +102,7 @@ Public Class EditorWindowsTests
             Assert.Equal("6000000", userIni.GetString("PCVertexPools", "DynamicVertexPool", ""))
             Assert.Equal("..\content\T3\Textures\DynamicallyLoaded", defaultIni.GetString("Paths", "DynamicTextures__x", ""))
             Assert.Equal("T3MainOptVersion.exe AutoPlay", File.ReadAllText(Path.Combine(system, "xbreboot.bat")))
-            Dim log As String = Install.PathOf(app.Folder, "launch.log")
-            Dim waited As Integer = 0
-            Do Until File.Exists(log) OrElse waited > 100
-                Threading.Thread.Sleep(50) : waited += 1
-            Loop
-            Assert.Equal("t3.exe -editor", File.ReadAllText(log).Trim())
+            Assert.Equal("t3.exe -editor", Install.LaunchLog(app.Folder))
         End Using
     End Sub
 

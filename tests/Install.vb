@@ -31,6 +31,16 @@ Friend Module Install
         Return Path.Combine(folder, relative.Replace("\"c, Path.DirectorySeparatorChar))
     End Function
 
+    ''' <summary>What the stand-in executables wrote to launch.log, once one has (five seconds at most).</summary>
+    Friend Function LaunchLog(ByVal folder As String) As String
+        Dim log As String = PathOf(folder, "launch.log")
+        For waited As Integer = 1 To 100
+            If System.IO.File.Exists(log) Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return System.IO.File.ReadAllText(log).Trim()
+    End Function
+
     ''' <summary>Replaces text in a file of an install.</summary>
     Friend Sub Edit(ByVal folder As String, ByVal relative As String, ByVal oldText As String, ByVal newText As String)
         Dim name As String = PathOf(folder, relative)

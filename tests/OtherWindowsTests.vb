@@ -71,12 +71,7 @@ Public Class OtherWindowsTests
     Public Sub StartT3RunsTheGameAndExitClosesTheWindow()
         Using app As New Started()
             app.Window.btnStartT3.PerformClick()
-            Dim log As String = Install.PathOf(app.Folder, "launch.log")
-            Dim waited As Integer = 0
-            Do Until File.Exists(log) OrElse waited > 100
-                Threading.Thread.Sleep(50) : waited += 1
-            Loop
-            Assert.Equal("T3Main.exe", File.ReadAllText(log).Trim())
+            Assert.Equal("T3Main.exe", Install.LaunchLog(app.Folder))
             app.Window.btnExit.PerformClick()
             Assert.True(app.Window.IsDisposed)
         End Using

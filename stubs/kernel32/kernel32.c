@@ -175,20 +175,18 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *d
 int WritePrivateProfileStringA(const char *section, const char *key, const char *value,
                                const char *file)
 {
-    char *text, **lines = NULL, *path, *entry = NULL;
+    char *text, **lines = NULL, *path, *entry;
     int count = 0, at, section_at, section_end, i;
     FILE *f;
-    if (section == NULL || key == NULL || file == NULL)
+    if (section == NULL || key == NULL || value == NULL || file == NULL)
         return 1;
     text = read_file(file);
     if (!text)
         text = strdup("");
     count = split_lines(text, &lines);
     at = find_key(lines, count, section, key, &section_at, &section_end);
-    if (value) {
-        entry = malloc(strlen(key) + strlen(value) + 2);
-        sprintf(entry, "%s=%s", key, value);
-    }
+    entry = malloc(strlen(key) + strlen(value) + 2);
+    sprintf(entry, "%s=%s", key, value);
     path = native_path(file);
     f = fopen(path, "wb");
     free(path);
@@ -199,16 +197,11 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
         return 0;
     }
     for (i = 0; i < count; i++) {
-        if (i == at) {
-            if (entry)
-                fprintf(f, "%s\r\n", entry);
-            continue;
-        }
-        fprintf(f, "%s\r\n", lines[i]);
-        if (at < 0 && entry && section_at >= 0 && i == section_end - 1)
+        fprintf(f, "%s\r\n", i == at ? entry : lines[i]);
+        if (at < 0 && section_at >= 0 && i == section_end - 1)
             fprintf(f, "%s\r\n", entry);
     }
-    if (section_at < 0 && entry)
+    if (section_at < 0)
         fprintf(f, "[%s]\r\n%s\r\n", section, entry);
     fclose(f);
     free(entry);
