@@ -14,14 +14,8 @@ Friend Module Install
         Loop
         source = Path.Combine(source, "stubs", "game")
         Dim target As String = Path.Combine(Path.GetTempPath(), "TDS-" & Path.GetRandomFileName())
-        For Each file As String In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
-            Dim copied As String = target & file.Substring(source.Length)
-            Directory.CreateDirectory(Path.GetDirectoryName(copied))
-            System.IO.File.Copy(file, copied)
-        Next
-        For Each exe As String In Directory.GetFiles(Path.Combine(target, "System"), "*.exe")
-            Process.Start("chmod", "+x """ & exe & """").WaitForExit()
-        Next
+        ' cp keeps the executables' run bits.
+        Process.Start("cp", "-r """ & source & """ """ & target & """").WaitForExit()
         If minimalist Then System.IO.File.WriteAllText(Path.Combine(target, "Uninstall_Minimalist_Project_1-4-1.exe"), "")
         Return target
     End Function

@@ -56,19 +56,17 @@ Friend Module Modal
         Return seen
     End Function
 
+    ''' <summary>Every control inside a window, at any depth.</summary>
+    Private Function ControlsIn(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(ControlsIn(c)))
+    End Function
+
     ''' <summary>A window's title, a message box's text, and the text of its controls.</summary>
     Friend Function TextOf(ByVal window As Form) As String
         Dim parts As New List(Of String) From {window.Text}
         Dim message As FieldInfo = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If message IsNot Nothing Then parts.Add(CStr(message.GetValue(window)))
-        Dim walk As Action(Of Control) = Nothing
-        walk = Sub(c)
-                   For Each child As Control In c.Controls
-                       parts.Add(child.Text)
-                       walk(child)
-                   Next
-               End Sub
-        walk(window)
+        parts.AddRange(ControlsIn(window).Select(Function(c) c.Text))
         Return String.Join(vbLf, parts)
     End Function
 
@@ -77,14 +75,7 @@ Friend Module Modal
         Dim buttons As New List(Of Button)
         Dim field As FieldInfo = window.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance)
         If field IsNot Nothing Then buttons.AddRange(CType(field.GetValue(window), Button()).Where(Function(b) b IsNot Nothing))
-        Dim walk As Action(Of Control) = Nothing
-        walk = Sub(c)
-                   For Each child As Control In c.Controls
-                       If TypeOf child Is Button Then buttons.Add(CType(child, Button))
-                       walk(child)
-                   Next
-               End Sub
-        walk(window)
+        buttons.AddRange(ControlsIn(window).OfType(Of Button)())
         buttons.First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
     End Sub
 

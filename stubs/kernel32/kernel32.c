@@ -138,7 +138,7 @@ static int find_key(char **lines, int count, const char *section, const char *ke
         trim(lines[i], &s, &len);
         if (len > 0)
             *section_end = i + 1;
-        if (key && is_key(lines[i], key, &value))
+        if (is_key(lines[i], key, &value))
             return i;
     }
     return -1;
