@@ -25,6 +25,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ASavedUserNameIsReadBackAtTheNextStartAndByReload()
+        Using app As New Started(prepare:=Sub(f)
+                                              Started.Settings.Save()
+                                              Started.Settings.Reload()
+                                          End Sub)
+            Assert.Empty(app.StartWindows)
+            Assert.Equal("Thief 3 Gold Tweaker - Tester's Config", app.Window.Text)
+            app.Window.ReloadToolStripMenuItem.PerformClick()
+            Assert.Equal("Tester", Started.Settings.UserName)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TweakControlsChangeTheirSettingsAndABarsBoxFollowsIt()
         Using app As New Started()
             app.Window.cbxNo3DLogo.Checked = True

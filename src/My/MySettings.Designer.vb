@@ -44,8 +44,7 @@ Namespace My
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.SettingsManageabilityAttribute(Global.System.Configuration.SettingsManageability.Roaming)>  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property UserConfig() As String
             Get
                 Return CType(Me("UserConfig"),String)
@@ -56,8 +55,7 @@ Namespace My
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.SettingsManageabilityAttribute(Global.System.Configuration.SettingsManageability.Roaming)>  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property UserName() As String
             Get
                 Return CType(Me("UserName"),String)
