@@ -107,7 +107,9 @@ Partial Friend Class T3GTweak
 
     Private Sub UseMinimalistsDefaultToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseMinimalistsDefaultToolStripMenuItem.Click
         ' The preset is imported straight away, with no confirmation prompt.
+        My.Settings.UserConfig = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\T3GTweakConfig\Minimalist.t3c"
         clsConfigImport.ImportConfig()
+        clsMulltiForms1.UpdateTBarVals()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -7,12 +7,8 @@ Public Class clsConfigImport
     Public Shared Function ImportConfig() As CallType()
         Dim INITOOL As clsIniFile
         Dim AppPath As String
-        ' When MinimalistInstall is off, the path is the file its caller stored in
-        ' My.Settings.UserConfig. Otherwise the fixed Minimalist.t3c under My Documents is read.
-        If My.Settings.MinimalistInstall = False Then
-            AppPath = My.Settings.UserConfig
-        Else : AppPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\T3GTweakConfig\Minimalist.t3c"
-        End If
+        ' The path is the file its caller stored in My.Settings.UserConfig.
+        AppPath = My.Settings.UserConfig
         ' This is built outside every Try, so an exception from the constructor reaches the caller
         ' without any warning box.
         INITOOL = New clsIniFile(AppPath)

@@ -37,6 +37,7 @@ Public Class ProfileTests
             Assert.Equal("Thief 3 Gold Tweaker - Minimalist's Config", app.Window.Text)
             Assert.Equal(75D, Started.Settings.LightGemScale)
             Assert.Equal(75, app.Window.tbarGemScale.Value)
+            Assert.Equal(75D, Decimal.Parse(app.Window.txtbxGemScale.Text))
             Assert.True(Started.Settings.NoOpeningMov)
             Assert.Equal(Color.FromArgb(42, 36, 82).ToArgb(), Started.Settings.ButtonColorDisabled.ToArgb())
             Assert.Equal(150D, Started.Settings.AIPlayerDamageMultExpert)
@@ -58,6 +59,18 @@ Public Class ProfileTests
             Assert.Equal(130D, Started.Settings.LightGemScale)
             Assert.Equal(130D, Decimal.Parse(app.Window.txtbxGemScale.Text))
             Assert.True(app.Window.cbxNoItemNames.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OpenProfileWithMinimalistInstalledImportsTheChosenFile()
+        Using app As New Started(minimalist:=True)
+            Dim profile As String = System.IO.Path.Combine(app.Folder, "chosen.t3c")
+            System.IO.File.WriteAllText(profile, T3GoldTweak.My.Resources.Minimalist.Replace("UserName=Minimalist", "UserName=Editor").Replace("LightGemScale=0.75", "LightGemScale=1.45"))
+            Modal.Answer(Sub() app.Window.OpenProfileToolStripMenuItem.PerformClick(),
+                         Sub(w) Modal.ChooseFile(app.Window.OpenFileDialog1, profile))
+            Assert.Equal("Editor", Started.Settings.UserName)
+            Assert.Equal(145D, Started.Settings.LightGemScale)
         End Using
     End Sub
 
