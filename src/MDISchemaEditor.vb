@@ -67,9 +67,9 @@ Public Class MDISchemaEditor
         SaveFileDialog1.Filter = "Text Files (*.sch)|*.sch|All Files (*.*)|*.*"
         If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim Filename As String = SaveFileDialog1.FileName
-            ' Save As writes only when the text has changed since loading; otherwise the chosen
-            ' file is left as it is.
-            If rtxtbxSourceSchema.Modified Then
+            ' Save As writes when the text has changed since loading or the chosen file is not the
+            ' opened one; otherwise the chosen file already holds this text.
+            If rtxtbxSourceSchema.Modified Or Filename <> Me.FileName Then
                 Try
                     My.Computer.FileSystem.WriteAllText(Filename, rtxtbxSourceSchema.Text, False, System.Text.Encoding.Default)
                 Catch ex As Exception
@@ -103,8 +103,13 @@ Public Class MDISchemaEditor
 
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         Dim currentfilename As String = statlblCurrentFile.Text
-        ' This writes to the path last picked in the open dialog, not to any Save As target.
-        My.Computer.FileSystem.WriteAllText(OpenFileDialog1.FileName, rtxtbxSourceSchema.Text, False, System.Text.Encoding.Default)
+        ' This writes to the path last picked in the open dialog, not to any Save As target. With
+        ' no file opened, it asks for a file as Save As does.
+        If FileName Is Nothing Then
+            SaveAsToolStripMenuItem.PerformClick()
+        Else
+            My.Computer.FileSystem.WriteAllText(OpenFileDialog1.FileName, rtxtbxSourceSchema.Text, False, System.Text.Encoding.Default)
+        End If
     End Sub
 
     Private Sub UndoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem.Click
@@ -132,7 +137,7 @@ Public Class MDISchemaEditor
     ''' <summary>
     ''' The combo index picks the preview font in the same order as the items.
     ''' </summary>
-    Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tscmbxGetFonts.Click
+    Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tscmbxGetFonts.SelectedIndexChanged
         If tscmbxGetFonts.SelectedIndex = 0 Then
             rtxtbxPreviewSchema.Font = TDSPapyrusFont
         End If
@@ -177,10 +182,10 @@ Public Class MDISchemaEditor
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         If rtxtbxSourceSchema.Modified = True Then
-            ' OK writes to the path last picked in the open dialog. Cancel skips the save, but
-            ' both boxes are still cleared.
+            ' OK saves as the Save button does. Cancel skips the save, but both boxes are still
+            ' cleared.
             If MsgBox("Your file has been modified, save changes?", MsgBoxStyle.OkCancel, "Save Changes?") = MsgBoxResult.Ok Then
-                My.Computer.FileSystem.WriteAllText(OpenFileDialog1.FileName, rtxtbxSourceSchema.Text, False, System.Text.Encoding.Default)
+                SaveToolStripButton_Click(sender, e)
             End If
             rtxtbxSourceSchema.Clear()
             rtxtbxPreviewSchema.Clear()

@@ -255,8 +255,12 @@ Partial Friend Class T3GTweak
             Dim StrRegKey As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Ion Storm\Thief - Deadly Shadows"
             ' Writing the path to HKEY_LOCAL_MACHINE lets the next start find the folder without
             ' prompting. SetValue creates the key if it is absent, and writing to this hive needs
-            ' write access to it.
-            My.Computer.Registry.SetValue(StrRegKey, "ION_ROOT", TDSTargetdir)
+            ' write access to it; without that, the folder is still used until the program exits.
+            Try
+                My.Computer.Registry.SetValue(StrRegKey, "ION_ROOT", TDSTargetdir)
+            Catch ex As Exception
+                MsgBox("Your TDS install could not be saved for the next start.")
+            End Try
             ReadConfig()
             UpdateTBarVals()
             ' The schema views still hold data from the previous install folder, so they are
@@ -320,24 +324,22 @@ Partial Friend Class T3GTweak
     Private Sub btnEditTDSIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditTDSIni.Click
         Dim TDSIniEditForm As New frmTDSIniEdit
         Dim strRegLoc As String
-        strRegLoc = statlblTDSInstall.Text & "\System\Default.ini"
-        If System.IO.File.Exists(strRegLoc) Or OpenFileDialog1.FileName Is Nothing = False Then
+        strRegLoc = statlblTDSInstall.Text & "\System\DEFAULT.INI"
+        If System.IO.File.Exists(strRegLoc) Or OpenFileDialog1.FileName <> "" Then
             frmTDSIniEdit.ShowDialog()
         Else
             MsgBox("Go back and choose your TDS Install Folder or your Config!")
         End If
     End Sub
     Private Sub UseDefaultValuesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseDefaultValuesToolStripMenuItem.Click
-        ' The name is kept on the clipboard across Reset, because Reset also clears UserName. This
-        ' replaces whatever the user had on the clipboard. Clipboard.SetText rejects empty text,
-        ' so a name must be set before this runs.
-        My.Computer.Clipboard.SetText(My.Settings.UserName)
+        ' The name is kept across Reset, because Reset also clears UserName.
+        Dim KeptUserName As String = My.Settings.UserName
         Dim MBResult As DialogResult = MessageBox.Show("Keep user name?", "?", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
         If MBResult = DialogResult.Yes Then
             ' Reset returns every setting to its default, including NoFading, ShowAdvanced and
             ' MinimalistInstall, not just the tweak values.
             My.Settings.Reset()
-            My.Settings.UserName = My.Computer.Clipboard.GetText
+            My.Settings.UserName = KeptUserName
             Me.Text = "Thief 3 Gold Tweaker - " & My.Settings.UserName & "'s Config"
             UpdateTBarVals()
         ElseIf MBResult = DialogResult.No Then

@@ -10,6 +10,10 @@ Public Class clsApplyConfig
     ''' lets turning an option back off restore the shown values.
     ''' </summary>
     Public Shared Function ApplyConfig() As CallType()
+        ' The game's files hold numbers with a decimal point, so they are written in the invariant
+        ' culture whatever the regional settings; the user's culture is back for the window.
+        Dim UserCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
 
         Dim SchemsPath As String
         ' The install folder comes from the status label on the main form, so that label must hold
@@ -758,6 +762,7 @@ Public Class clsApplyConfig
         inidefault.WriteString("Difficulty", "Difficulty_AIToPlayerDamage_Mult_Expert", Format((My.Settings.AIPlayerDamageMultExpert / 100), "0.00"))
 
 
+        Threading.Thread.CurrentThread.CurrentCulture = UserCulture
         'Updates the trackbar values
         clsMulltiForms1.UpdateTBarVals()
 

@@ -6,6 +6,10 @@ Public Class clsReadCurrentInstall
     ''' Missing files, unparsable numbers or out-of-range colours throw out of this method.
     ''' </summary>
     Public Shared Function ReadConfig() As CallType()
+        ' The game's files hold numbers with a decimal point, so they are read in the invariant
+        ' culture whatever the regional settings; the user's culture is back for the window.
+        Dim UserCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
 
         ' The ini files live in the System subfolder, and this path already ends with a backslash.
         Dim T3InstallFolder As String = CType(T3GTweak.statlblTDSInstall.Text & "\System\", String)
@@ -608,6 +612,7 @@ Public Class clsReadCurrentInstall
         My.Settings.CombatSpeedMultValueExpert = ExpertCBTSpd
         My.Settings.AIPlayerDamageMultExpert = ExpertDMG
 
+        Threading.Thread.CurrentThread.CurrentCulture = UserCulture
         ' This must stay last, so the trackbars are refreshed only after every setting above has
         ' been assigned.
         clsMulltiForms1.UpdateTBarVals()

@@ -28,20 +28,21 @@ Public Class clsT3GIniWrite
 	
 	Public Shared Function SearchValue(ByVal File As String, ByVal Value As String) As String
 		Dim line As String
-		Dim myReader As System.IO.StreamReader = New System.IO.StreamReader(File)
+		Using myReader As System.IO.StreamReader = New System.IO.StreamReader(File)
 		
 		While myReader.Peek <> -1 'Reads the Line and searches for "="
 			line = myReader.ReadLine
 			Dim lineArray() As String = Split(line, "=")
 			
 			' Key must equal the whole text before the first "="; first matching line wins. For
-			' "a=b=c", "b" is returned.
-			If lineArray(0) = Value Then 'if string is found on the left of "=" the Value on the right will be returned
+			' "a=b=c", "b" is returned. A line with no "=" holds no key.
+			If lineArray.Length > 1 AndAlso lineArray(0) = Value Then 'if string is found on the left of "=" the Value on the right will be returned
 				myReader.Close()
 				Return lineArray(1)
 			End If
 		End While
 		myReader.Close()
+		End Using
 		Return ""
 	End Function
 End Class

@@ -133,6 +133,8 @@ Public Class frmConfigPreview
         ' The preview is read back after every write, so it shows the whole template with these
         ' keys set in it, not just the keys written here.
         rtxtbxConfigPreview.Text = My.Computer.FileSystem.ReadAllText(Path)
+        ' The box now holds the text, so the temp copy is removed.
+        My.Computer.FileSystem.DeleteFile(Path)
 
 
     End Sub

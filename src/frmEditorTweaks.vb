@@ -60,7 +60,8 @@ Public Class frmEditorTweaks
         Else
             chkbxShareTex.Checked = False
         End If
-        If GetETexFolder = GetPCTexFolder Then
+        ' The box stays checked only when the "e" folder is shared as well as the Xbox one.
+        If GetETexFolder = GetPCTexFolder And chkbxShareTex.Checked Then
             chkbxShareTex.Checked = True
         Else
             chkbxShareTex.Checked = False
@@ -165,6 +166,12 @@ Public Class frmEditorTweaks
             DefaultIniVals.WriteString("Editor.EditorEngine", "HideActorsDuringPan", "True")
         Else
             DefaultIniVals.WriteString("Editor.EditorEngine", "HideActorsDuringPan", "False")
+        End If
+
+        If chkbxGodMode.Checked = True Then
+            DefaultIniVals.WriteString("Editor.EditorEngine", "GodMode", "True")
+        Else
+            DefaultIniVals.WriteString("Editor.EditorEngine", "GodMode", "False")
         End If
 
         If chkbxBlockFiles.Checked = True Then

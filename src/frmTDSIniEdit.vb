@@ -19,23 +19,56 @@ Public Class frmTDSIniEdit
         ' backslash, since "\System\" is appended directly.
         Dim strTDSLocation As String = T3GTweak.statlblTDSInstall.Text & "\System\"
         'IGNORE ERRORS for CTD
+        ' Each file loads in its own Try, as each saves in its own, so a missing or unreadable file
+        ' leaves only its own tab empty and the other files still load.
+        Dim FileMissing As Boolean = False
         Try
-            ' The files load in tab order inside one Try, so the first missing or unreadable file
-            ' stops the rest: earlier tabs keep their text and later tabs stay empty.
             rtxtbxDefaultIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "DEFAULT.INI")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3CamIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3Camera.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3HudIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3Hud.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3ItemGridIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3ItemGrid.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3PhysicsSoundIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3PhysicsSound.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3PlayerAnimsIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3PlayerAnims.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3UIIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3UI.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3UILightsIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3UILights.ini")
+        Catch ex As Exception
+            FileMissing = True
+        End Try
+        Try
             rtxtbxT3UISoupIni.Text = My.Computer.FileSystem.ReadAllText(strTDSLocation & "T3UISoup.ini")
         Catch ex As Exception
-            ' Any read failure shows this same message, whichever file caused it.
-            MsgBox("Oops! One of your files is missing. Not my fault...")
-            Exit Sub
+            FileMissing = True
         End Try
+        ' Any read failure shows this same message once, whichever file caused it.
+        If FileMissing Then MsgBox("Oops! One of your files is missing. Not my fault...")
     End Sub
 
     Private Sub tsbtnEditSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnEditSave.Click

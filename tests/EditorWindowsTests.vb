@@ -36,6 +36,22 @@ Public Class EditorWindowsTests
     End Sub
 
     <Fact>
+    Public Sub IniEditorLoadsEveryFileThatIsThereAndWithoutAnInstallWarns()
+        Using app As New Started()
+            File.Delete(Install.PathOf(app.Folder, "System\T3Camera.ini"))
+            Dim soup As String = Nothing
+            Dim seen = Modal.Answer(Sub() app.Window.btnEditTDSIni.PerformClick(),
+                                    Sub(d) Modal.Click(d, "OK"),
+                                    Sub(d) soup = Program.Forms.frmTDSIniEdit.rtxtbxT3UISoupIni.Text)
+            Assert.Contains("One of your files is missing", seen(0))
+            Assert.Equal(2, seen.Count)
+            Assert.Contains("[SmokeySoup]", soup)
+            File.Delete(Install.PathOf(app.Folder, "System\DEFAULT.INI"))
+            Assert.Contains("Go back and choose your TDS Install Folder or your Config!", Modal.Answer(Sub() app.Window.btnEditTDSIni.PerformClick()).Single())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BookEditorOpensPreviewsInTheChosenFontSavesAndClosesWithAPrompt()
         Using app As New Started()
             Dim book As String = Install.PathOf(app.Folder, "CONTENT\T3\Books\English\HelpText.sch")
@@ -46,10 +62,8 @@ Public Class EditorWindowsTests
                                         e.OpenToolStripMenuItem.PerformClick()
                                         preview = e.rtxtbxPreviewSchema.Text.Replace(vbCr, "")
                                         e.tscmbxGetFonts.SelectedIndex = 2
-                                        e.tscmbxGetFonts.PerformClick()
                                         Assert.Equal(CSng(CInt(81 / 1.6875)), e.rtxtbxPreviewSchema.Font.SizeInPoints)
                                         e.tscmbxGetFonts.SelectedIndex = 0
-                                        e.tscmbxGetFonts.PerformClick()
                                         Assert.Equal(CSng(CInt(81 / 2.222222)), e.rtxtbxPreviewSchema.Font.SizeInPoints)
                                         e.rtxtbxSourceSchema.Text = e.rtxtbxSourceSchema.Text.Replace("Keep to the dark", "Stay in the dark")
                                         e.SaveToolStripButton.PerformClick()
@@ -70,19 +84,49 @@ Public Class EditorWindowsTests
     End Sub
 
     <Fact>
+    Public Sub BookEditorSavesANewTextWhereTheUserChoosesAndSavesAsAnOpenedBook()
+        Using app As New Started()
+            Dim book As String = Install.PathOf(app.Folder, "CONTENT\T3\Books\English\HelpText.sch")
+            Dim saved As String = Path.Combine(app.Folder, "saved.sch")
+            Dim closed As String = Path.Combine(app.Folder, "closed.sch")
+            Dim copy As String = Path.Combine(app.Folder, "copy.sch")
+            Dim e As MDISchemaEditor = Program.Forms.MDISchemaEditor
+            Modal.Answer(Sub() app.Window.Button1.PerformClick(),
+                         Sub(d)
+                             e.rtxtbxSourceSchema.Text = "TextEntry ""New"""
+                             e.rtxtbxSourceSchema.Modified = True
+                             e.SaveToolStripButton.PerformClick()
+                             e.CloseToolStripMenuItem.PerformClick()
+                             e.OpenToolStripMenuItem.PerformClick()
+                             e.SaveAsToolStripMenuItem.PerformClick()
+                         End Sub,
+                         Sub(d) Modal.ChooseFile(e.SaveFileDialog1, saved),
+                         Sub(d) Modal.Click(d, "OK"),
+                         Sub(d) Modal.ChooseFile(e.SaveFileDialog1, closed),
+                         Sub(d) Modal.ChooseFile(e.OpenFileDialog1, book),
+                         Sub(d) Modal.ChooseFile(e.SaveFileDialog1, copy))
+            Assert.Equal("TextEntry ""New""", File.ReadAllText(saved))
+            Assert.Equal("TextEntry ""New""", File.ReadAllText(closed))
+            Assert.Equal(File.ReadAllText(book), File.ReadAllText(copy))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditorTweaksReadApplyRevertAndStartTheEditor()
         Using app As New Started()
             Dim system As String = Install.PathOf(app.Folder, "System")
             Dim defaultIni As New clsIniFile(app.Folder & "\System\DEFAULT.INI")
             Dim userIni As New clsIniFile(app.Folder & "\user.ini")
             defaultIni.WriteString("Paths", "DynamicTextures__x", "elsewhere")
+            defaultIni.WriteString("Paths", "DynamicTextures__e", "..\content\T3\PCTextures\DynamicallyLoaded")
             Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
             Dim read As Object() = Nothing
             Dim seen = Modal.Answer(Sub() app.Window.btnEditorTweaks.PerformClick(),
                                     Sub(d)
                                         Dim f = Program.Forms.frmEditorTweaks
-                                        read = {f.chkbxHideActors.Checked, f.chkbxGodMode.Checked, f.numStatVert.Value, f.numAutoSaveIndex.Value, f.lstbxPackages.Items.Count}
+                                        read = {f.chkbxHideActors.Checked, f.chkbxGodMode.Checked, f.numStatVert.Value, f.numAutoSaveIndex.Value, f.lstbxPackages.Items.Count, f.chkbxShareTex.Checked}
                                         f.chkbxHideActors.Checked = False
+                                        f.chkbxGodMode.Checked = True
                                         f.numDynVert.Value = 6000000
                                         f.btnApply.PerformClick()
                                         f.RevertToDefaultsToolStripMenuItem.PerformClick()
@@ -96,9 +140,10 @@ Public Class EditorWindowsTests
                                             Environment.SetEnvironmentVariable("PATH", oldPath)
                                         End Try
                                     End Sub)
-            Assert.Equal(New Object() {True, False, 8000000D, 5D, 2}, read)
+            Assert.Equal(New Object() {True, False, 8000000D, 5D, 2, False}, read)
             Assert.Contains("Your configuration has been applied", seen(1))
             Assert.Equal("False", defaultIni.GetString("Editor.EditorEngine", "HideActorsDuringPan", ""))
+            Assert.Equal("True", defaultIni.GetString("Editor.EditorEngine", "GodMode", ""))
             Assert.Equal("6000000", userIni.GetString("PCVertexPools", "DynamicVertexPool", ""))
             Assert.Equal("..\content\T3\Textures\DynamicallyLoaded", defaultIni.GetString("Paths", "DynamicTextures__x", ""))
             Assert.Equal("T3MainOptVersion.exe AutoPlay", File.ReadAllText(Path.Combine(system, "xbreboot.bat")))

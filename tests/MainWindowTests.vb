@@ -64,7 +64,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub UseDefaultValuesAnsweredNoResetsAChangedValue()
+    Public Sub UseDefaultValuesAnsweredNoResetsAChangedValueAndYesKeepsEvenAnEmptyName()
         Using app As New Started()
             Scroll(app.Window.tbarLoadScrTipSize, 150)
             Assert.Equal(150D, Started.Settings.LoadTipFontSize)
@@ -73,6 +73,9 @@ Public Class MainWindowTests
             Assert.Equal(81, app.Window.tbarLoadScrTipSize.Value)
             Assert.Equal(81D, Decimal.Parse(app.Window.txtbxLoadTips.Text))
             Assert.True(String.IsNullOrEmpty(Started.Settings.UserName))
+            Modal.Answer(Sub() app.Window.UseDefaultValuesToolStripMenuItem.PerformClick(), Sub(w) Modal.Click(w, "Yes"))
+            Assert.Equal("", Started.Settings.UserName)
+            Assert.Equal("Thief 3 Gold Tweaker - 's Config", app.Window.Text)
         End Using
     End Sub
 
@@ -110,6 +113,23 @@ Public Class MainWindowTests
             clsMulltiForms1.UpdateTBarVals()
             Assert.Equal(170D, Decimal.Parse(app.Window.txtbxAIExp.Text))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartAndApplyUseTheGamesDecimalPointWhateverTheRegionalSettings()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using app As New Started()
+                Assert.Equal(81D, Started.Settings.LoadTipFontSize)
+                Modal.Answer(Sub() clsApplyConfig.ApplyConfig())
+                Assert.Equal("Papyrus_21,0.81,0.80", New clsIniFile(app.Folder & "\System\DEFAULT.INI").GetString("FontMappings", "Papyrus14__tp", ""))
+                Assert.Equal("1.00", New clsIniFile(app.Folder & "\System\T3UI.ini").GetString("LightGem", "Scale_X", ""))
+                Assert.Equal("de-DE", Threading.Thread.CurrentThread.CurrentCulture.Name)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>

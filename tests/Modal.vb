@@ -24,6 +24,8 @@ Friend Module Modal
                     Dim timer As New Timer With {.Interval = 30}
                     AddHandler timer.Tick,
                         Sub()
+                            ' A file dialog shows the same window each time: once hidden, it counts as new.
+                            handled.RemoveAll(Function(f) Not f.Visible)
                             Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not handled.Contains(f))
                             If shown Is Nothing Then Return
                             handled.Add(shown)
