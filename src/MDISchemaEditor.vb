@@ -106,7 +106,7 @@ Public Class MDISchemaEditor
         ' This writes to the path last picked in the open dialog, not to any Save As target. With
         ' no file opened, it asks for a file as Save As does.
         If FileName Is Nothing Then
-            SaveAsToolStripMenuItem.PerformClick()
+            SaveAsToolStripMenuItem_Click(sender, e)
         Else
             My.Computer.FileSystem.WriteAllText(OpenFileDialog1.FileName, rtxtbxSourceSchema.Text, False, System.Text.Encoding.Default)
         End If
