@@ -14,6 +14,8 @@ Public Class clsApplyConfig
         ' culture whatever the regional settings; the user's culture is back for the window.
         Dim UserCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        ' The culture is given back in Finally, so a run that throws leaves the window's own.
+        Try
 
         Dim SchemsPath As String
         ' The install folder comes from the status label on the main form, so that label must hold
@@ -762,7 +764,9 @@ Public Class clsApplyConfig
         inidefault.WriteString("Difficulty", "Difficulty_AIToPlayerDamage_Mult_Expert", Format((My.Settings.AIPlayerDamageMultExpert / 100), "0.00"))
 
 
-        Threading.Thread.CurrentThread.CurrentCulture = UserCulture
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = UserCulture
+        End Try
         'Updates the trackbar values
         clsMulltiForms1.UpdateTBarVals()
 

@@ -10,6 +10,8 @@ Public Class clsReadCurrentInstall
         ' culture whatever the regional settings; the user's culture is back for the window.
         Dim UserCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        ' The culture is given back in Finally, so a run that throws leaves the window's own.
+        Try
 
         ' The ini files live in the System subfolder, and this path already ends with a backslash.
         Dim T3InstallFolder As String = CType(T3GTweak.statlblTDSInstall.Text & "\System\", String)
@@ -612,7 +614,9 @@ Public Class clsReadCurrentInstall
         My.Settings.CombatSpeedMultValueExpert = ExpertCBTSpd
         My.Settings.AIPlayerDamageMultExpert = ExpertDMG
 
-        Threading.Thread.CurrentThread.CurrentCulture = UserCulture
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = UserCulture
+        End Try
         ' This must stay last, so the trackbars are refreshed only after every setting above has
         ' been assigned.
         clsMulltiForms1.UpdateTBarVals()

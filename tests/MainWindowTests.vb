@@ -126,6 +126,13 @@ Public Class MainWindowTests
                 Assert.Equal("Papyrus_21,0.81,0.80", New clsIniFile(app.Folder & "\System\DEFAULT.INI").GetString("FontMappings", "Papyrus14__tp", ""))
                 Assert.Equal("1.00", New clsIniFile(app.Folder & "\System\T3UI.ini").GetString("LightGem", "Scale_X", ""))
                 Assert.Equal("de-DE", Threading.Thread.CurrentThread.CurrentCulture.Name)
+                Dim helpText As String = Install.PathOf(app.Folder, "CONTENT\T3\Books\English\HelpText.sch")
+                File.Delete(helpText)
+                File.Delete(helpText & ".bak")
+                Assert.ThrowsAny(Of Exception)(Sub() clsReadCurrentInstall.ReadConfig())
+                Assert.Equal("de-DE", Threading.Thread.CurrentThread.CurrentCulture.Name)
+                Assert.ThrowsAny(Of Exception)(Sub() Modal.Answer(Sub() clsApplyConfig.ApplyConfig()))
+                Assert.Equal("de-DE", Threading.Thread.CurrentThread.CurrentCulture.Name)
             End Using
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
