@@ -329,6 +329,9 @@ Friend Partial Class T3GTweak
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GetFontsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShowT3EdTweaksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents btnTxtColor As System.Windows.Forms.Button
+    Public WithEvents btnHUDColor2 As System.Windows.Forms.Button
+    Public WithEvents btnBtnColorPressed As System.Windows.Forms.Button
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -1,4 +1,0 @@
-Partial Class T3GTweak
-    Inherits System.Windows.Forms.Form
-
-End Class
