@@ -102,7 +102,6 @@ Public Class MDISchemaEditor
     End Sub
 
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
-        Dim currentfilename As String = statlblCurrentFile.Text
         ' This writes to the path last picked in the open dialog, not to any Save As target. With
         ' no file opened, it asks for a file as Save As does.
         If FileName Is Nothing Then

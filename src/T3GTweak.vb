@@ -88,8 +88,6 @@ Partial Friend Class T3GTweak
             UseMinimalistsDefaultToolStripMenuItem.Enabled = False
             UseMinimalistsDefaultToolStripMenuItem.Visible = False
         End If
-        Dim MinimalistLoc As String
-        MinimalistLoc = statlblMinimalist.Text
 
         'Check to see if T3GTweakConfig is in the user's documents folder and if not create it
         'Generate T3GTweakConfig folder location
@@ -322,7 +320,6 @@ Partial Friend Class T3GTweak
         My.Settings.ButtonColorDisabled = ColorDialog6.Color
     End Sub
     Private Sub btnEditTDSIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditTDSIni.Click
-        Dim TDSIniEditForm As New frmTDSIniEdit
         Dim strRegLoc As String
         strRegLoc = statlblTDSInstall.Text & "\System\DEFAULT.INI"
         If System.IO.File.Exists(strRegLoc) Or OpenFileDialog1.FileName <> "" Then

@@ -27,7 +27,6 @@ Public Class clsApplyConfig
         Dim HelpTextPath As String
         Dim QuotesPath As String
         Dim UIPath As String
-        Dim T3CameraPath As String
         Dim InventoryPath As String
 
 
@@ -36,9 +35,6 @@ Public Class clsApplyConfig
 
         Dim inidefault As New clsIniFile(SchemsPath & "DEFAULT.INI")
         Dim iniT3Camera As String = SchemsPath & "T3Camera.ini"
-        Dim T3CameraINI As New clsIniFile(SchemsPath & "T3Hud.ini")
-        Dim T3ItemGridINI As New clsIniFile(SchemsPath & "T3ItemGrid.ini")
-        Dim T3PhysicsSoundINI As New clsIniFile(SchemsPath & "T3PhysicsSound.ini")
         Dim T3PlayerAnimsINI As New clsIniFile(SchemsPath & "T3PlayerAnims.ini")
         Dim T3UIINI As New clsIniFile(SchemsPath & "T3UI.ini")
         Dim T3UILightsINI As New clsIniFile(SchemsPath & "T3UILights.ini")

@@ -14,21 +14,13 @@ Public Class clsReadCurrentInstall
         Try
 
         ' The ini files live in the System subfolder, and this path already ends with a backslash.
-        Dim T3InstallFolder As String = CType(T3GTweak.statlblTDSInstall.Text & "\System\", String)
+        Dim T3InstallFolder As String = T3GTweak.statlblTDSInstall.Text & "\System\"
         Dim objIniFileDefault As New clsIniFile(T3InstallFolder & "DEFAULT.INI")
-        Dim T3CameraFileString As String = CType(T3InstallFolder & "T3Camera.ini", Char())
-        Dim objIniFileT3Hud As New clsIniFile(T3InstallFolder & "T3Hud.ini")
-        Dim objIniFileT3ItemGrid As New clsIniFile(T3InstallFolder & "T3ItemGrid.ini")
-        Dim objIniFileT3PhysicsSound As New clsIniFile(T3InstallFolder & "T3PhysicsSound.ini")
         Dim objIniFileT3PlayerAnims As New clsIniFile(T3InstallFolder & "T3PlayerAnims.ini")
         Dim objIniFileT3UI As New clsIniFile(T3InstallFolder & "T3UI.ini")
         Dim objIniFileT3UILights As New clsIniFile(T3InstallFolder & "T3UILights.ini")
         Dim objIniFileT3UISoup As New clsIniFile(T3InstallFolder & "T3UISoup.ini")
-        Dim T3TDSFolder As String = CType(T3GTweak.statlblTDSInstall.Text, String)
-        Dim HelpTextFolder As String = CType(T3TDSFolder & "\CONTENT\T3\Books\English\HelpText.sch", Char())
-        Dim QuotesFolder As String = CType(T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\Quotes.sch", Char())
-        Dim UIBookFolder As String = CType(T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\UI.sch", Char())
-        Dim inventoryTagsFolder As String = CType(T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\Inventory.sch", Char())
+        Dim T3TDSFolder As String = T3GTweak.statlblTDSInstall.Text
         Dim FileExist As Boolean
         ' The add-on counts as installed only when its uninstaller sits in the game root.
         FileExist = My.Computer.FileSystem.FileExists(T3TDSFolder & "\Uninstall_Minimalist_Project_1-4-1.exe")
@@ -48,7 +40,6 @@ Public Class clsReadCurrentInstall
             T3GTweak.UseMinimalistsDefaultToolStripMenuItem.Enabled = False
             T3GTweak.UseMinimalistsDefaultToolStripMenuItem.Visible = False
         End If
-        Dim Minimalist As String = CType(T3GTweak.statlblMinimalist.Text, String)
 
         Dim ShowIntroMovies = objIniFileDefault.GetString("PCStartup", "ShowIntroMovies", "")
         '"d:\content\t3\VideoTextures\eidos-logo.bik;d:\content\t3\VideoTextures\ionstorm-logo.bik;d:\content\t3\VideoTextures\Copyright.bik;d:\content\t3\VideoTextures\nvidia.bik;d:\content\t3\VideoTextures\eax.bik"
@@ -154,7 +145,7 @@ Public Class clsReadCurrentInstall
         End If
 
         Dim strFlavorTxt As String
-        strFlavorTxt = My.Computer.FileSystem.ReadAllText(CType(T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\Quotes.sch", String))
+        strFlavorTxt = My.Computer.FileSystem.ReadAllText(T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\Quotes.sch")
         Dim x() As String
         x = strFlavorTxt.Split(Chr(34))
         frmCurrentInstallTemp.lstbxQuotes.Items.Clear()

@@ -8,10 +8,6 @@ Public Class frmConfigPreviewEditor
 
     Private Sub frmConfigPreviewEditor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim DefaultIniPath As String = T3GTweak.statlblTDSInstall.Text & "\" & "System\"
-
-        Dim INI As New clsIniFile(DefaultIniPath & "DEFAULT.INI")
-
         ' Clear first: each Insert index must not exceed the current item count, so indexes 0 to
         ' 16 only work on an empty list.
         lbxConfigPreviewEditor.Items.Clear()
@@ -40,7 +36,6 @@ Public Class frmConfigPreviewEditor
     End Sub
 
     Private Sub tsbtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnSave.Click
-        Dim CurrentData As String = lbxConfigPreviewEditor.Text
         lbxConfigPreviewEditor.Refresh()
         With SaveFileDialog1
             .Filter = "T3G Tweaker Editor Config(*.ed.t3c)|*.ed.t3c|All Files (*.*)|*.*"

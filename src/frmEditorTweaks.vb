@@ -96,9 +96,9 @@ Public Class frmEditorTweaks
 
         ' A NumericUpDown throws if Value falls outside Minimum to Maximum. These pools must be
         ' between 500,000 and 16,000,000 in user.ini.
-        numDynVert.Value = CInt(GetDynVertPoolInt)
-        numStatVert.Value = CInt(GetStatVertPoolInt)
-        numStatShadVert.Value = CInt(GetStatShadVertPoolInt)
+        numDynVert.Value = GetDynVertPoolInt
+        numStatVert.Value = GetStatVertPoolInt
+        numStatShadVert.Value = GetStatShadVertPoolInt
 
         ' The autosave index must be between 1 and 50, or this throws.
         numAutoSaveIndex.Value = GetAutoSaveIndexInt
