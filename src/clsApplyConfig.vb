@@ -17,11 +17,11 @@ Public Class clsApplyConfig
         ' The culture is given back in Finally, so a run that throws leaves the window's own.
         Try
 
-        Dim SchemsPath As String
+        Dim T3SystemFolder As String
         ' The install folder comes from the status label on the main form, so that label must hold
         ' the game's install folder before this runs. All INI files are looked up under its System
         ' folder.
-        SchemsPath = My.Forms.T3GTweak.statlblTDSInstall.Text & "\System\"
+        T3SystemFolder = My.Forms.T3GTweak.statlblTDSInstall.Text & "\System\"
 
 
         Dim HelpTextPath As String
@@ -30,23 +30,23 @@ Public Class clsApplyConfig
         Dim InventoryPath As String
 
 
-        Dim T3INIPath As String
-        T3INIPath = My.Forms.T3GTweak.statlblTDSInstall.Text
+        Dim T3TDSFolder As String
+        T3TDSFolder = My.Forms.T3GTweak.statlblTDSInstall.Text
 
-        Dim inidefault As New clsIniFile(SchemsPath & "DEFAULT.INI")
-        Dim iniT3Camera As String = SchemsPath & "T3Camera.ini"
-        Dim T3PlayerAnimsINI As New clsIniFile(SchemsPath & "T3PlayerAnims.ini")
-        Dim T3UIINI As New clsIniFile(SchemsPath & "T3UI.ini")
-        Dim T3UILightsINI As New clsIniFile(SchemsPath & "T3UILights.ini")
-        Dim T3UISoupINI As New clsIniFile(SchemsPath & "T3UISoup.ini")
+        Dim inidefault As New clsIniFile(T3SystemFolder & "DEFAULT.INI")
+        Dim iniT3Camera As String = T3SystemFolder & "T3Camera.ini"
+        Dim T3PlayerAnimsINI As New clsIniFile(T3SystemFolder & "T3PlayerAnims.ini")
+        Dim T3UIINI As New clsIniFile(T3SystemFolder & "T3UI.ini")
+        Dim T3UILightsINI As New clsIniFile(T3SystemFolder & "T3UILights.ini")
+        Dim T3UISoupINI As New clsIniFile(T3SystemFolder & "T3UISoup.ini")
 
-        HelpTextPath = T3INIPath & "\CONTENT\T3\Books\English\HelpText.sch"
+        HelpTextPath = T3TDSFolder & "\CONTENT\T3\Books\English\HelpText.sch"
 
-        QuotesPath = T3INIPath & "\CONTENT\T3\Books\English\String_Tags\Quotes.sch"
+        QuotesPath = T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\Quotes.sch"
 
-        UIPath = T3INIPath & "\CONTENT\T3\Books\English\String_Tags\UI.sch"
+        UIPath = T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\UI.sch"
 
-        InventoryPath = T3INIPath & "\CONTENT\T3\Books\English\String_Tags\Inventory.sch"
+        InventoryPath = T3TDSFolder & "\CONTENT\T3\Books\English\String_Tags\Inventory.sch"
 
         'if statement for no Intro Movies
         If My.Settings.NoOpeningMov Then

@@ -29,12 +29,12 @@ Public Class clsIniFile
         strFilename = Filename
     End Sub
 
-    Public Function GetKey(ByVal Section As String, ByVal [Default] As String, ByVal Value As String) As String
+    Public Function GetKey(ByVal Section As String, ByVal Key As String, ByVal [Default] As String) As String
         Dim i As Integer
         ' Values longer than 255 characters come back cut short, because the buffer holds 256
         ' characters including the terminating null.
         Dim strTemp As New System.Text.StringBuilder(256)
-        i = GetPrivateProfileString(Section, [Default], Value, strTemp, strTemp.Capacity, strFilename)
+        i = GetPrivateProfileString(Section, Key, [Default], strTemp, strTemp.Capacity, strFilename)
         If i > 0 Then
             GetKey = Microsoft.VisualBasic.Left(strTemp.ToString, i)
             End If

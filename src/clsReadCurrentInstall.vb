@@ -14,12 +14,12 @@ Public Class clsReadCurrentInstall
         Try
 
         ' The ini files live in the System subfolder, and this path already ends with a backslash.
-        Dim T3InstallFolder As String = T3GTweak.statlblTDSInstall.Text & "\System\"
-        Dim objIniFileDefault As New clsIniFile(T3InstallFolder & "DEFAULT.INI")
-        Dim objIniFileT3PlayerAnims As New clsIniFile(T3InstallFolder & "T3PlayerAnims.ini")
-        Dim objIniFileT3UI As New clsIniFile(T3InstallFolder & "T3UI.ini")
-        Dim objIniFileT3UILights As New clsIniFile(T3InstallFolder & "T3UILights.ini")
-        Dim objIniFileT3UISoup As New clsIniFile(T3InstallFolder & "T3UISoup.ini")
+        Dim T3SystemFolder As String = T3GTweak.statlblTDSInstall.Text & "\System\"
+        Dim objIniFileDefault As New clsIniFile(T3SystemFolder & "DEFAULT.INI")
+        Dim objIniFileT3PlayerAnims As New clsIniFile(T3SystemFolder & "T3PlayerAnims.ini")
+        Dim objIniFileT3UI As New clsIniFile(T3SystemFolder & "T3UI.ini")
+        Dim objIniFileT3UILights As New clsIniFile(T3SystemFolder & "T3UILights.ini")
+        Dim objIniFileT3UISoup As New clsIniFile(T3SystemFolder & "T3UISoup.ini")
         Dim T3TDSFolder As String = T3GTweak.statlblTDSInstall.Text
         Dim FileExist As Boolean
         ' The add-on counts as installed only when its uninstaller sits in the game root.
@@ -308,7 +308,7 @@ Public Class clsReadCurrentInstall
 
 
         Dim camString As String
-        camString = My.Computer.FileSystem.ReadAllText(T3InstallFolder & "\T3Camera.ini")
+        camString = My.Computer.FileSystem.ReadAllText(T3SystemFolder & "\T3Camera.ini")
         Dim istCam() As String
         ' The split into tokens happens before the ';' check, so istCam is filled from the whole
         ' file even when camString is cleared below.
